@@ -486,9 +486,9 @@ Public Class Form1
             Me.Hide()
         Else
             If SplitContainer1.Orientation = Orientation.Vertical Then
-                SplitContainer1.SplitterDistance = SplitContainer1.Width \ 4 * 3
+                SplitContainer1.SplitterDistance = SplitContainer1.Width * 3 \ 4
             Else
-                SplitContainer1.SplitterDistance = SplitContainer1.Height \ 4 * 3
+                SplitContainer1.SplitterDistance = SplitContainer1.Height * 3 \ 4
             End If
             Me.ShowInTaskbar = True
 
