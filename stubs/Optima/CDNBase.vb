@@ -57,9 +57,11 @@ Namespace CDNBase
                 Dim typ = dok.TypDokumentu
                 Dim numer = dokumenty.Root.Elements.Count(Function(d) CInt(d.Element("TypDokumentu")) = typ) + 1
                 dok.NumerPelny = New Dictionary(Of Integer, String) From {{302, "FA"}, {305, "PA"}, {308, "RO"}}(typ) & "/" & numer & "/" & dok.DataDok.Year
-                Using pisz = dokumenty.Root.CreateWriter()
+                Dim zapisany As New XDocument
+                Using pisz = zapisany.CreateWriter()
                     zapis.Serialize(pisz, dok)
                 End Using
+                dokumenty.Root.Add(zapisany.Root)
             Next
             Nowe.Clear()
             dokumenty.Save(plik)
