@@ -182,7 +182,7 @@ Public Class Form1
             ' Column 0 is the "generuj" checkbox. The grid is read-only, so the value is toggled
             ' in code. The generate button is enabled only while at least one row is checked.
             If e.ColumnIndex = 0 Then
-                DGV_Aukcje.Rows(e.RowIndex).Cells(e.ColumnIndex).Value = Not DGV_Aukcje.Rows(e.RowIndex).Cells(e.ColumnIndex).Value
+                DGV_Aukcje.Rows(e.RowIndex).Cells(e.ColumnIndex).Value = Not CBool(DGV_Aukcje.Rows(e.RowIndex).Cells(e.ColumnIndex).Value)
                 Button_doRO.Enabled = False
                 For Each _row As DataGridViewRow In DGV_Aukcje.Rows
                     If _row.Cells(e.ColumnIndex).Value = True Then
