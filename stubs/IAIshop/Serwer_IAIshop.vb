@@ -156,16 +156,20 @@ Public Class Serwer_IAIshop
     Private Function Aktualizuj(ByVal zapytanie As Object) As Object
         Dim z = CType(zapytanie, IAI_update_Koszyk.requestType)
         If Not Zalogowany(z.authenticate?.userLogin, z.authenticate?.authenticateKey) Then
-            Return New IAI_update_Koszyk.responseType With {.errors = New IAI_update_Koszyk.errorsType With {.faultCode = 2, .faultString = "Błędny login lub klucz."}}
+            Return BladAktualizacji(2, "Błędny login lub klucz.")
         End If
         For Each zmiana In z.params.orders
             Dim zamowienie = Dane.Zamowienia.FirstOrDefault(Function(o) o.orderSerialNumber = zmiana.orderSerialNumber)
             If zamowienie Is Nothing Then
-                Return New IAI_update_Koszyk.responseType With {.errors = New IAI_update_Koszyk.errorsType With {.faultCode = 1, .faultString = "Nie ma zamówienia " & zmiana.orderSerialNumber}}
+                Return BladAktualizacji(1, "Nie ma zamówienia " & zmiana.orderSerialNumber)
             End If
             zamowienie.orderDetails.orderStatus = zmiana.orderStatus
         Next
-        Return New IAI_update_Koszyk.responseType With {.errors = New IAI_update_Koszyk.errorsType With {.faultCode = 0, .faultString = ""}}
+        Return BladAktualizacji(0, "")
+    End Function
+
+    Private Shared Function BladAktualizacji(ByVal kod As Integer, ByVal opis As String) As IAI_update_Koszyk.responseType
+        Return New IAI_update_Koszyk.responseType With {.errors = New IAI_update_Koszyk.errorsType With {.faultCode = kod, .faultString = opis}}
     End Function
 
 End Class
