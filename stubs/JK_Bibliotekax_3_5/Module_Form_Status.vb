@@ -5,6 +5,7 @@ Public Module Module_Form_Status
 
     Public _Form_Status As Form
     Public _Form_Status_Opis As RichTextBox
+    Private ReadOnly _Kolory As New Dictionary(Of String, Color) From {{"#C", Color.Red}, {"#P", Color.Orange}, {"#Z", Color.Green}}
 
     ''' <summary>
     ''' Adds a line to the status window, which shows on first use. A leading #C, #P or #Z colours
@@ -17,7 +18,6 @@ Public Module Module_Form_Status
             _Form_Status.Controls.Add(_Form_Status_Opis)
         End If
         _Form_Status.Show()
-        Dim _Kolory As New Dictionary(Of String, Color) From {{"#C", Color.Red}, {"#P", Color.Orange}, {"#Z", Color.Green}}
         Dim _Kolor = Color.Black
         If _Tekst.Length >= 2 AndAlso _Kolory.TryGetValue(_Tekst.Substring(0, 2), _Kolor) Then _Tekst = _Tekst.Substring(2)
         _Form_Status_Opis.SelectionStart = _Form_Status_Opis.TextLength

@@ -27,6 +27,7 @@ Namespace CDNBase
     Public Class AdoSession
         Friend ReadOnly Dane As Dane
         Friend ReadOnly Nowe As New List(Of CDNHlmn.DokumentHaMag)
+        Private Shared ReadOnly Symbole As New Dictionary(Of Integer, String) From {{302, "FA"}, {305, "PA"}, {308, "RO"}}
 
         Public Sub New()
             Using plik As New StreamReader(Sciezka("Optima_dane.xml"))
@@ -56,7 +57,7 @@ Namespace CDNBase
             For Each dok In Nowe
                 Dim typ = dok.TypDokumentu
                 Dim numer = dokumenty.Root.Elements.Count(Function(d) CInt(d.Element("TypDokumentu")) = typ) + 1
-                dok.NumerPelny = New Dictionary(Of Integer, String) From {{302, "FA"}, {305, "PA"}, {308, "RO"}}(typ) & "/" & numer & "/" & dok.DataDok.Year
+                dok.NumerPelny = Symbole(typ) & "/" & numer & "/" & dok.DataDok.Year
                 Dim zapisany As New XDocument
                 Using pisz = zapisany.CreateWriter()
                     zapis.Serialize(pisz, dok)
