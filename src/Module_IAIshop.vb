@@ -42,20 +42,17 @@ Module Module_IAIshop
     Public Sub GetCategories()
         Try
             Dim service As New JK_IAIshop2OPT.IAI_get_Kategorie.ProductsCategoriesIdoSellService()
+            service.Url = JK_LastChar(JK_Rejestry.Rejestr_Odczytaj("Adres sklepu", False).ToString.Trim, "/") & "api/?gate=productscategoriesidosell/get/68/soap"
+            Dim Haslo_Uzytkonika() As String = JK_Rejestry.Rejestr_Odczytaj("Konto IAIshop", False).ToString.Split(",")
             Dim request As New JK_IAIshop2OPT.IAI_get_Kategorie.requestType()
             request.authenticate = New JK_IAIshop2OPT.IAI_get_Kategorie.authenticateType()
-            request.authenticate.userLogin = "shopuser"
-            request.authenticate.authenticateKey = GenerateKey(HashPassword("YOUR_PASSWORD"))
+            request.authenticate.userLogin = Haslo_Uzytkonika(0)
+            request.authenticate.authenticateKey = GenerateKey(HashPassword(Haslo_Uzytkonika(1)))
 
             request.params = New JK_IAIshop2OPT.IAI_get_Kategorie.paramsType
             request.params.languagesIds = New JK_IAIshop2OPT.IAI_get_Kategorie.languageIdType() {Nothing}
             request.params.languagesIds(0) = IAI_get_Kategorie.languageIdType.pol
-            request.params.categoriesIdoSellIds = {"1"}
-            request.params.categoriesIdoSellIds(0) = "categoriesIdoSellIds"
-            request.params.categoriesIdoSellNames = {"1"}
-            request.params.categoriesIdoSellNames(0) = "categoriesIdoSellNames"
-            request.params.categoriesIdoSellPaths = {"1"}
-            request.params.categoriesIdoSellPaths(0) = "categoriesIdoSellPaths"
+            ' No id, name or path filter is set, so every category comes back.
 
             Dim response As JK_IAIshop2OPT.IAI_get_Kategorie.responseType = service.get(request)
             oo()
