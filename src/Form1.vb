@@ -381,8 +381,8 @@ Public Class Form1
                                 Dim _trn_kod_tw As String = _product.productSizeCodeExternal
 
                                 ' When the shop item has no external code, the user is asked for
-                                ' one. If the dialog is cancelled or left empty, the line is only
-                                ' logged as missing.
+                                ' one. If the dialog is cancelled or left empty, the line is
+                                ' logged as missing and the document is not saved.
                                 If _trn_kod_tw.Trim = "" Then
                                     Dim _Form_Wprowadz As New JK_Bibliotekax_3_5.Form_Wprowadz
                                     _Form_Wprowadz.Text = "Wprowadź kod z Optimy dla towaru: "
@@ -396,6 +396,7 @@ Public Class Form1
                                     If _Form_Wprowadz.ShowDialog = Windows.Forms.DialogResult.OK Then
                                         _trn_kod_tw = _Form_Wprowadz.TextBox.Text
                                     End If
+                                    _Form_Wprowadz.Dispose()
                                     Dim TrN_data_Wystawienia As Object = 0
                                 End If
 
@@ -407,6 +408,7 @@ Public Class Form1
 
                                 Else
                                     Form_Status_Dodaj_Opis("#CBrak wpisanego kodu towaru w IAIshopie!")
+                                    _dodano_pelny_koszyk = False
                                 End If
 
                                 oo()
@@ -444,7 +446,7 @@ Public Class Form1
                         If _Czy_Wersja_Demo = True Then
                             Form_Status_Dodaj_Opis("#CWersja demo NIE zapisuje dokumentów do Optimy!")
                         Else
-                            ' The document is saved only if no product line threw an exception.
+                            ' The document is saved only if every product line got its goods.
                             ' The shop status is changed only after a successful save.
                             If _dodano_pelny_koszyk = True Then
                                 Form_Status_Dodaj_Opis("Zapisuję dokument ...")

@@ -70,10 +70,16 @@ Public Class ImportTesty
     End Sub
 
     <Fact>
-    Public Sub Brakujacy_kod_towaru_jest_pytany_a_anulowanie_zostawia_pozycje_bez_towaru()
-        Using s As New Srodowisko("Status koszyka po imporcie", "")
+    Public Sub Brakujacy_kod_towaru_jest_pytany_a_anulowanie_nie_zapisuje_dokumentu()
+        Using s As New Srodowisko()
             Module_JK_Licencja._Czy_Wersja_Demo = False
             s.Wczytaj()
+            Srodowisko.Odpowiedz(Of Form_Wprowadz)(Sub(o) o.CancelButton.PerformClick())
+            s.Generuj("piotr_z")
+            Assert.Contains("Brak wpisanego kodu towaru w IAIshopie!", Srodowisko.Log)
+            Assert.Empty(Srodowisko.Dokumenty)
+            Assert.Contains("piotr_z", s.Lista)
+
             Srodowisko.Odpowiedz(Of Form_Wprowadz)(Sub(o)
                                                        Assert.Equal("Podkładka korkowa pod kubek", o.Label_Grupy.Text)
                                                        o.TextBox.Text = "PODKLADKA-05"
@@ -81,11 +87,7 @@ Public Class ImportTesty
                                                    End Sub)
             s.Generuj("piotr_z")
             Assert.Equal({"PODKLADKA-05 3 4.5", "MISKA-03 2 24.9", "Dostawa 1 9.99"}, Pozycje(Srodowisko.Dokumenty("PA/1/" & Date.Now.Year)))
-
-            Srodowisko.Odpowiedz(Of Form_Wprowadz)(Sub(o) o.CancelButton.PerformClick())
-            s.Generuj("piotr_z")
-            Assert.Contains("Brak wpisanego kodu towaru w IAIshopie!", Srodowisko.Log)
-            Assert.Equal({" 0 0", "MISKA-03 2 24.9", "Dostawa 1 9.99"}, Pozycje(Srodowisko.Dokumenty("PA/2/" & Date.Now.Year)))
+            Assert.DoesNotContain("piotr_z", s.Lista)
         End Using
     End Sub
 
