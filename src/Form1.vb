@@ -237,7 +237,7 @@ Public Class Form1
 
         ' The list is reloaded from the shop after every attempt, even a failed login, so all
         ' checkmarks are cleared.
-        Me.Button_Wczytaj_Allegro.PerformClick()
+        Me.Button_Wczytaj_Allegro_Click(sender, e)
     End Sub
 
     Private Sub Importuj_RO()

@@ -97,7 +97,7 @@ Public Class OknoGlowneTesty
             Srodowisko.Odpowiedz(Of Form_Wprowadz)(Sub(o) o.DialogResult = DialogResult.Cancel)
             cykl.Invoke(s.Okno.Timer1, {EventArgs.Empty})
             Assert.Equal(5, s.Okno.DGV_Aukcje.RowCount)
-            Assert.All(s.Okno.DGV_Aukcje.Rows.Cast(Of DataGridViewRow), Sub(r) Assert.Equal(True, r.Cells(0).Value))
+            Assert.All(s.Okno.DGV_Aukcje.Rows.Cast(Of DataGridViewRow), Sub(r) Assert.False(CBool(r.Cells(0).Value)))
             Assert.Equal(5, Srodowisko.Log.Split({"Dodaję dokument"}, StringSplitOptions.None).Length - 1)
             Assert.True(s.Okno.Timer1.Enabled AndAlso s.Okno.Enabled)
 
