@@ -12,10 +12,9 @@ Module Module_IAIshop
     ''' local midnight, so the clock must agree with the shop's date.
     ''' </summary>
     Public Function GenerateKey(ByVal hashedPassword As String) As String
-        Dim Password As String
         Dim Hash As System.Security.Cryptography.HashAlgorithm = System.Security.Cryptography.SHA1.Create()
-        Password = String.Format("{0:yyyyMMdd}", DateTime.Now)
-        Dim passwordInBytes As Byte() = System.Text.Encoding.UTF8.GetBytes(Password & hashedPassword)
+        Dim today As String = String.Format("{0:yyyyMMdd}", DateTime.Now)
+        Dim passwordInBytes As Byte() = System.Text.Encoding.UTF8.GetBytes(today & hashedPassword)
         Dim key As Byte() = Hash.ComputeHash(passwordInBytes)
         Dim result As String = String.Empty
         For Each b As Byte In key
@@ -43,15 +42,14 @@ Module Module_IAIshop
         Try
             Dim service As New JK_IAIshop2OPT.IAI_get_Kategorie.ProductsCategoriesIdoSellService()
             service.Url = JK_LastChar(JK_Rejestry.Rejestr_Odczytaj("Adres sklepu", False).ToString.Trim, "/") & "api/?gate=productscategoriesidosell/get/68/soap"
-            Dim Haslo_Uzytkonika() As String = JK_Rejestry.Rejestr_Odczytaj("Konto IAIshop", False).ToString.Split(",")
+            Dim Konto_IAIshop() As String = JK_Rejestry.Rejestr_Odczytaj("Konto IAIshop", False).ToString.Split(",")
             Dim request As New JK_IAIshop2OPT.IAI_get_Kategorie.requestType()
             request.authenticate = New JK_IAIshop2OPT.IAI_get_Kategorie.authenticateType()
-            request.authenticate.userLogin = Haslo_Uzytkonika(0)
-            request.authenticate.authenticateKey = GenerateKey(HashPassword(Haslo_Uzytkonika(1)))
+            request.authenticate.userLogin = Konto_IAIshop(0)
+            request.authenticate.authenticateKey = GenerateKey(HashPassword(Konto_IAIshop(1)))
 
             request.params = New JK_IAIshop2OPT.IAI_get_Kategorie.paramsType
-            request.params.languagesIds = New JK_IAIshop2OPT.IAI_get_Kategorie.languageIdType() {Nothing}
-            request.params.languagesIds(0) = IAI_get_Kategorie.languageIdType.pol
+            request.params.languagesIds = {IAI_get_Kategorie.languageIdType.pol}
             ' No id, name or path filter is set, so every category comes back.
 
             Dim response As JK_IAIshop2OPT.IAI_get_Kategorie.responseType = service.get(request)
@@ -72,11 +70,11 @@ Module Module_IAIshop
             ' The setting holds login and password separated by a comma. A password containing
             ' a comma is cut at the first comma. Without a comma the index fails and the
             ' function returns Nothing.
-            Dim Haslo_Uzytkonika() As String = JK_Rejestry.Rejestr_Odczytaj("Konto IAIshop", False).ToString.Split(",")
+            Dim Konto_IAIshop() As String = JK_Rejestry.Rejestr_Odczytaj("Konto IAIshop", False).ToString.Split(",")
             Dim request As New IAI_get_Koszyk.requestType()
             request.authenticate = New IAI_get_Koszyk.authenticateType()
-            request.authenticate.userLogin = Haslo_Uzytkonika(0)
-            request.authenticate.authenticateKey = GenerateKey(HashPassword(Haslo_Uzytkonika(1)))
+            request.authenticate.userLogin = Konto_IAIshop(0)
+            request.authenticate.authenticateKey = GenerateKey(HashPassword(Konto_IAIshop(1)))
 
             request.params = New IAI_get_Koszyk.paramsType
             request.params.orderPrepaidStatus = JK_Rejestry.Rejestr_Odczytaj("Status przedpłaty", False).ToString
@@ -106,15 +104,14 @@ Module Module_IAIshop
 
             Dim service As New IAI_update_Koszyk.ApiOrdersService()
             service.Url = JK_LastChar(JK_Rejestry.Rejestr_Odczytaj("Adres sklepu", False).ToString.Trim, "/") & "api/?gate=orders/update/78/soap"
-            Dim Haslo_Uzytkonika() As String = JK_Rejestry.Rejestr_Odczytaj("Konto IAIshop", False).ToString.Split(",")
+            Dim Konto_IAIshop() As String = JK_Rejestry.Rejestr_Odczytaj("Konto IAIshop", False).ToString.Split(",")
             Dim request As New IAI_update_Koszyk.requestType()
             request.authenticate = New IAI_update_Koszyk.authenticateType()
-            request.authenticate.userLogin = Haslo_Uzytkonika(0)
-            request.authenticate.authenticateKey = GenerateKey(HashPassword(Haslo_Uzytkonika(1)))
+            request.authenticate.userLogin = Konto_IAIshop(0)
+            request.authenticate.authenticateKey = GenerateKey(HashPassword(Konto_IAIshop(1)))
 
             request.params = New IAI_update_Koszyk.paramsType
             request.params.orders = {New IAI_update_Koszyk.orderType}
-            request.params.orders(0) = New IAI_update_Koszyk.orderType
             request.params.orders(0).orderSerialNumber = orderId
             ' Without this flag the XML serializer leaves out the Integer serial number.
             request.params.orders(0).orderSerialNumberSpecified = True
