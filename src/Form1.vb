@@ -128,10 +128,6 @@ Public Class Form1
         DGV_Aukcje.Rows.Clear()
         DGV_Paczki_Pozycje.Rows.Clear()
 
-        Dim _dt As New DataTable
-
-        Dim _i_Wyn = 0
-
         My.Application.DoEvents()
 
         Dim _i_Row As Integer = -1
@@ -139,7 +135,6 @@ Public Class Form1
         For Each _res As IAI_get_Koszyk.ResultType In wyniki.Results
             oo()
             My.Application.DoEvents()
-            _i_Wyn += 1
 
             _i_Row = DGV_Aukcje.Rows.Add(1)
 
@@ -156,10 +151,9 @@ Public Class Form1
             DGV_Aukcje.Rows(_i_Row).Cells("DGV_Aukcje_Platnosc").Value = _res.orderDetails.payments.orderPaymentType
             DGV_Aukcje.Rows(_i_Row).Cells("DGV_Aukcje_StatusPlatnosci").Value = _res.orderDetails.orderStatus
 
-            Dim _Aukcja As Object = _res
             ' The whole order object is kept in the row Tag. SelectionChanged and Importuj_RO read
             ' it back from there.
-            DGV_Aukcje.Rows(_i_Row).Tag = _Aukcja
+            DGV_Aukcje.Rows(_i_Row).Tag = _res
         Next
 
         DGV_Aukcje.ClearSelection()
@@ -179,9 +173,9 @@ Public Class Form1
 
         If e.RowIndex > -1 Then
 
-            ' Column 0 is the "generuj" checkbox. The grid is read-only, so the value is toggled
-            ' in code. The generate button is enabled only while at least one row is checked.
-            If e.ColumnIndex = 0 Then
+            ' The "generuj" checkbox column. The grid is read-only, so the value is toggled in
+            ' code. The generate button is enabled only while at least one row is checked.
+            If e.ColumnIndex = DGV_Aukcje_Generuj.Index Then
                 DGV_Aukcje.Rows(e.RowIndex).Cells(e.ColumnIndex).Value = Not CBool(DGV_Aukcje.Rows(e.RowIndex).Cells(e.ColumnIndex).Value)
                 Button_doRO.Enabled = False
                 For Each _row As DataGridViewRow In DGV_Aukcje.Rows
@@ -243,7 +237,7 @@ Public Class Form1
     Private Sub Importuj_RO()
 
         ' Only a trimmed, case-insensitive "RO" selects RO. Any other value means FA/PA.
-        Dim _doc_tup = If((Rejestr_Odczytaj("Symbol importowanego dokumentu <FA/PA lub RO>", False).ToString.Trim.ToUpper = "RO"), True, False)
+        Dim _czy_RO = If((Rejestr_Odczytaj("Symbol importowanego dokumentu <FA/PA lub RO>", False).ToString.Trim.ToUpper = "RO"), True, False)
 
         ' Only "NIE" turns the buffer off. Any other value, empty included, keeps documents in the
         ' buffer.
@@ -254,10 +248,10 @@ Public Class Form1
 
         Module_IAIshop.Status_Koszyka_Update = Rejestr_Odczytaj("Status koszyka po imporcie", False).ToString.Trim
 
-        Dim libCode_Dostawa = Rejestr_Odczytaj("Kod dostawy (usługa)", False).ToString.Trim
+        Dim _kod_dostawy = Rejestr_Odczytaj("Kod dostawy (usługa)", False).ToString.Trim
 
 
-        Dim _was_cia_faktura As Boolean = False
+        Dim _czy_faktura As Boolean = False
 
         ' Each checked row becomes its own document in a fresh session. An exception is caught per
         ' order, so one failing order does not stop the rest.
@@ -281,18 +275,18 @@ Public Class Form1
 
                         ' Any value other than "n", empty included, counts as an invoice request.
                         ' This is the same test as in the grid column.
-                        _was_cia_faktura = If(_Koszyk_to_import.orderDetails.clientRequestInvoice = "n", False, True)
+                        _czy_faktura = If(_Koszyk_to_import.orderDetails.clientRequestInvoice = "n", False, True)
 
                         ' The RO setting wins over the invoice flag. Otherwise an invoice request
                         ' picks one pair of values and no request picks the other. Rodzaj must
                         ' stay equal to TypDokumentu times 1000, e.g. 302 gives 302000.
-                        _dok.Rodzaj = IIf(_doc_tup, 308000, IIf(_was_cia_faktura, 302000, 305000))
-                        _dok.TypDokumentu = IIf(_doc_tup, 308, IIf(_was_cia_faktura, 302, 305))
+                        _dok.Rodzaj = IIf(_czy_RO, 308000, IIf(_czy_faktura, 302000, 305000))
+                        _dok.TypDokumentu = IIf(_czy_RO, 308, IIf(_czy_faktura, 302, 305))
 
                         _dok.Bufor = If(_bufor = False, 0, 1)
 
 
-                        If _was_cia_faktura = False Then
+                        If _czy_faktura = False Then
 
                             ' Customer codes are compared upper-cased, and single quotes are
                             ' doubled so the value fits inside the quoted filter.
@@ -341,8 +335,8 @@ Public Class Form1
                         ' The name is split over two 50-character fields. A 70-character firm name
                         ' puts characters 1–50 in PodNazwa1 and 51–70 in PodNazwa2. Anything past
                         ' 100 characters is dropped.
-                        _dok.PodNazwa1 = Mid(IIf(_was_cia_faktura, _Koszyk_to_import.clientResult.clientBillingAddress.clientFirm, _Koszyk_to_import.clientResult.clientBillingAddress.clientFirstName & " " & _Koszyk_to_import.clientResult.clientBillingAddress.clientLastName), 1, 50)
-                        _dok.PodNazwa2 = Mid(IIf(_was_cia_faktura, _Koszyk_to_import.clientResult.clientBillingAddress.clientFirm, _Koszyk_to_import.clientResult.clientBillingAddress.clientFirstName & " " & _Koszyk_to_import.clientResult.clientBillingAddress.clientLastName), 51, 50)
+                        _dok.PodNazwa1 = Mid(IIf(_czy_faktura, _Koszyk_to_import.clientResult.clientBillingAddress.clientFirm, _Koszyk_to_import.clientResult.clientBillingAddress.clientFirstName & " " & _Koszyk_to_import.clientResult.clientBillingAddress.clientLastName), 1, 50)
+                        _dok.PodNazwa2 = Mid(IIf(_czy_faktura, _Koszyk_to_import.clientResult.clientBillingAddress.clientFirm, _Koszyk_to_import.clientResult.clientBillingAddress.clientFirstName & " " & _Koszyk_to_import.clientResult.clientBillingAddress.clientLastName), 51, 50)
 
                         _dok.PodNazwa3 = "(" & _Koszyk_to_import.clientResult.clientAccount.clientEmail & ")"
 
@@ -356,14 +350,14 @@ Public Class Form1
 
                         ' The login in parentheses is appended before the split, so it counts
                         ' toward the same 100 characters.
-                        _dok.OdbNazwa1 = Mid(IIf(_was_cia_faktura, _Koszyk_to_import.clientResult.clientDeliveryAddress.clientDeliveryAddressFirm, _Koszyk_to_import.clientResult.clientDeliveryAddress.clientDeliveryAddressFirstName & " " & _Koszyk_to_import.clientResult.clientDeliveryAddress.clientDeliveryAddressLastName) & " (" & _Koszyk_to_import.clientResult.clientAccount.clientLogin & ")", 1, 50)
-                        _dok.OdbNazwa2 = Mid(IIf(_was_cia_faktura, _Koszyk_to_import.clientResult.clientDeliveryAddress.clientDeliveryAddressFirm, _Koszyk_to_import.clientResult.clientDeliveryAddress.clientDeliveryAddressFirstName & " " & _Koszyk_to_import.clientResult.clientDeliveryAddress.clientDeliveryAddressLastName) & " (" & _Koszyk_to_import.clientResult.clientAccount.clientLogin & ")", 51, 50)
+                        _dok.OdbNazwa1 = Mid(IIf(_czy_faktura, _Koszyk_to_import.clientResult.clientDeliveryAddress.clientDeliveryAddressFirm, _Koszyk_to_import.clientResult.clientDeliveryAddress.clientDeliveryAddressFirstName & " " & _Koszyk_to_import.clientResult.clientDeliveryAddress.clientDeliveryAddressLastName) & " (" & _Koszyk_to_import.clientResult.clientAccount.clientLogin & ")", 1, 50)
+                        _dok.OdbNazwa2 = Mid(IIf(_czy_faktura, _Koszyk_to_import.clientResult.clientDeliveryAddress.clientDeliveryAddressFirm, _Koszyk_to_import.clientResult.clientDeliveryAddress.clientDeliveryAddressFirstName & " " & _Koszyk_to_import.clientResult.clientDeliveryAddress.clientDeliveryAddressLastName) & " (" & _Koszyk_to_import.clientResult.clientAccount.clientLogin & ")", 51, 50)
 
                         _dok.OdbEmail = _Koszyk_to_import.clientResult.clientAccount.clientEmail
 
-                        Dim the_Magazyn As MagazynClass = JK_OPT_Sesja.CreateObject("CDN.Magazyny").Item("Mag_Symbol = '" & JK_Rejestry.Rejestr_Odczytaj("Domyślny magazyn dla sprzedaży", False).ToString.Trim.Replace("'", "''") & "'")
+                        Dim _magazyn As MagazynClass = JK_OPT_Sesja.CreateObject("CDN.Magazyny").Item("Mag_Symbol = '" & JK_Rejestry.Rejestr_Odczytaj("Domyślny magazyn dla sprzedaży", False).ToString.Trim.Replace("'", "''") & "'")
 
-                        _dok.MagazynZrodlowyID = the_Magazyn.ID
+                        _dok.MagazynZrodlowyID = _magazyn.ID
 
 
                         _dok.Uwagi = _Koszyk_to_import.orderDetails.orderNote
@@ -372,7 +366,7 @@ Public Class Form1
 
                         Dim _dodano_pelny_koszyk As Boolean = True
 
-                        Dim _products_in_cart As Object() = _Koszyk_to_import.orderDetails.productsResults
+                        Dim _products_in_cart As IAI_get_Koszyk.productResultType() = _Koszyk_to_import.orderDetails.productsResults
                         Form_Status_Dodaj_Opis("             ilość pozycji do dodania: " & _products_in_cart.Length)
                         For Each _product As IAI_get_Koszyk.productResultType In _products_in_cart
                             Dim _poz As CDNHlmn.ElementHaMagClass = _dok.Elementy.AddNew()
@@ -397,7 +391,6 @@ Public Class Form1
                                         _trn_kod_tw = _Form_Wprowadz.TextBox.Text
                                     End If
                                     _Form_Wprowadz.Dispose()
-                                    Dim TrN_data_Wystawienia As Object = 0
                                 End If
 
                                 If Not _trn_kod_tw.Trim = "" Then
@@ -430,11 +423,11 @@ Public Class Form1
                         If .Cells("DGV_Aukcje_Dostawa").Value <> "Odbiór osobisty" Then
                             Dim _poz As CDNHlmn.ElementHaMagClass = _dok.Elementy.AddNew()
 
-                            Form_Status_Dodaj_Opis("             dodaję usługę transportu " & libCode_Dostawa & " : " & .Cells("DGV_Aukcje_Dostawa").Value & " cena: " & _Koszyk_to_import.orderDetails.payments.orderCurrency.orderDeliveryCost)
+                            Form_Status_Dodaj_Opis("             dodaję usługę transportu " & _kod_dostawy & " : " & .Cells("DGV_Aukcje_Dostawa").Value & " cena: " & _Koszyk_to_import.orderDetails.payments.orderCurrency.orderDeliveryCost)
 
-                            Dim Kod_Dostawa As CDNTwrb1.Towar = JK_OPT_Sesja.CreateObject("CDN.Towary").Item("twr_kod= '" & libCode_Dostawa.Replace("'", "''") & "'")
+                            Dim _towar_dostawy As CDNTwrb1.Towar = JK_OPT_Sesja.CreateObject("CDN.Towary").Item("twr_kod= '" & _kod_dostawy.Replace("'", "''") & "'")
 
-                            _poz.TowarKod = Kod_Dostawa.Kod
+                            _poz.TowarKod = _towar_dostawy.Kod
                             _poz.Ilosc = 1
                             _poz.CenaT = _Koszyk_to_import.orderDetails.payments.orderCurrency.orderDeliveryCost
 
@@ -525,7 +518,7 @@ Public Class Form1
         ' Disabling the form blocks user input while the cycle works through the grid and the
         ' accounting sessions.
         Me.Enabled = False
-        Dim _st1 = TSL_Status.Text()
+        Dim _poprzedni_status = TSL_Status.Text()
         Me.Refresh()
 
         TSP1.Visible = True
@@ -554,7 +547,7 @@ Public Class Form1
         TSP1.Visible = False
 
         ' Puts back the status text captured before the run.
-        TSL_Status.Text = _st1
+        TSL_Status.Text = _poprzedni_status
         dzialanie_automatyczne = False
         Me.Enabled = True
 
